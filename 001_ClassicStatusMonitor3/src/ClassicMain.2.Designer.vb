@@ -1,0 +1,73 @@
+Partial Class ClassicMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Classic1GroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ConectToSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClassicSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents C1L6 As System.Windows.Forms.Label
+    Friend WithEvents C1L5 As System.Windows.Forms.Label
+    Friend WithEvents C1L4 As System.Windows.Forms.Label
+    Friend WithEvents C1L3 As System.Windows.Forms.Label
+    Friend WithEvents C1L2 As System.Windows.Forms.Label
+    Friend WithEvents C1L1 As System.Windows.Forms.Label
+    Friend WithEvents myTimer1 As System.Windows.Forms.Timer
+    Friend WithEvents ExceptionMessageTextLabel As System.Windows.Forms.Label
+    Friend WithEvents SettingsPictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents SettingsPictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents StatUsPicBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ChargeStateLabel As System.Windows.Forms.Label
+    Friend WithEvents ErrorPicture_Box1 As System.Windows.Forms.PictureBox
+    Friend WithEvents CL1AUG_TableLayoutPa As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents AUX2LedBox As System.Windows.Forms.PictureBox
+    Friend WithEvents C1Data3 As System.Windows.Forms.Label
+    Friend WithEvents C1Data4 As System.Windows.Forms.Label
+    Friend WithEvents C1Data1 As System.Windows.Forms.Label
+    Friend WithEvents C1Data2 As System.Windows.Forms.Label
+    Friend WithEvents C1Data6 As System.Windows.Forms.Label
+    Friend WithEvents C1Data5 As System.Windows.Forms.Label
+    Friend WithEvents AUXLabel1 As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel3 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents AUG1Label As System.Windows.Forms.Label
+    Friend WithEvents AUG1LedRedBox As System.Windows.Forms.PictureBox
+    Friend WithEvents C1Data7 As System.Windows.Forms.Label
+    Friend WithEvents C1Data8 As System.Windows.Forms.Label
+    Friend WithEvents AUG1LedBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Classic2GroupBox As System.Windows.Forms.GroupBox
+
+    Friend WithEvents TableLayoutPanel5 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents CL2AUG_TableLayoutPanelTableLayoutPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents AUX2LedRedC2Box As System.Windows.Forms.PictureBox
+    Friend WithEvents AUX1LedRedC2Box As System.Windows.Forms.PictureBox
+    Friend WithEvents C2L5 As System.Windows.Forms.Label
+    Friend WithEvents C2L4 As System.Windows.Forms.Label
+    Friend WithEvents AUXC2Label As System.Windows.Forms.Label
+    Friend WithEvents C2L3 As System.Windows.Forms.Label
+    Friend WithEvents C2L2 As System.Windows.Forms.Label
+    Friend WithEvents C2L1 As System.Windows.Forms.Label
+    Friend WithEvents C2Data1 As System.Windows.Forms.Label
+    Friend WithEvents C2Data5 As System.Windows.Forms.Label
+    Friend WithEvents C2Data3 As System.Windows.Forms.Label
+    Friend WithEvents C2Data4 As System.Windows.Forms.Label
+    Friend WithEvents C2Data2 As System.Windows.Forms.Label
+    Friend WithEvents C2L6 As System.Windows.Forms.Label
+    Friend WithEvents C2Data6 As System.Windows.Forms.Label
+    Friend WithEvents BatVoltLabel As System.Windows.Forms.Label
+    Friend WithEvents C2Data7 As System.Windows.Forms.Label
+    Friend WithEvents C2L7 As System.Windows.Forms.Label
+    Friend WithEvents C2LBatv As System.Windows.Forms.Label
+    Friend WithEvents C2DatBatVolt As System.Windows.Forms.Label
+    Friend WithEvents C2DataChrState As System.Windows.Forms.Label
+    Friend WithEvents Cl2ChrgStatLab As System.Windows.Forms.Label
+    Friend WithEvents ConectLedBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents ConectLedBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents TableLayoutPanel4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TotWattsBox As System.Windows.Forms.PictureBox
+    Friend WithEvents Classic3GroupBox As System.Windows.Forms.GroupBox
+
+End Class

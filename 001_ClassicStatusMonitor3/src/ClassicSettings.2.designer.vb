@@ -1,0 +1,4 @@
+Partial Class ClassicSettings
+    Inherits System.Windows.Forms.Form
+
+End Class
