@@ -20,11 +20,11 @@ Module Helpers
     Public ReadOnly PollRegisters As String() = {"4114 532", "4115 987", "4116 125", "4117 25", "4118 650",
                                                  "4119 1280", "4124 47", "4129 16384", "4131 253", "4137 150"}
 
-    Function StartDevice(ParamArray lines As String()) As ClassicDevice
+    Function StartDevice(lines As String(), Optional port As Integer = 0) As ClassicDevice
         Dim file = Path.GetTempFileName()
         IO.File.WriteAllLines(file, lines)
         Dim device As New ClassicDevice(file)
-        device.Start(0)
+        device.Start(port)
         Return device
     End Function
 
@@ -55,9 +55,11 @@ Module Helpers
         End Get
     End Property
 
-    ' Classic 1 at 127.0.0.1 on the given port, Classic 2 and 3 on theirs or left off.
+    ' The default settings, but Classic 1 at 127.0.0.1 on the given port, Classic 2 and 3 on theirs
+    ' or left off.
     Sub PointSettings(port1 As Integer, Optional port2 As Integer = 0, Optional port3 As Integer = 0)
         TagImages()
+        Settings.Reset()
         Settings.Classic1IP = "127.0.0.1"
         Settings.Classic1Port = port1.ToString()
         Settings.Classic2IP = "127.0.0.1"
@@ -67,13 +69,15 @@ Module Helpers
         Settings.C1ConTimeOut = "2"
         Settings.C2ConTimeOut = "2"
         Settings.C3ConTimeOut = "2"
-        Settings.C1UpDateTime = "1.5"
         Settings.AddSecondClassic_check = port2 <> 0
         Settings.AddThirdClassic_Check = port3 <> 0
     End Sub
 
     ' Shows the monitor as the program does and lets its first poll run.
     Function ShowMain() As ClassicStatusMonitor3.ClassicMain
+        For Each leftOver In Application.OpenForms.Cast(Of Form)().ToArray()
+            leftOver.Close()
+        Next
         Main.Show()
         Pump(Function() Main.ConectLedBox1.Image IsNot Nothing AndAlso Main.ConectLedBox1.Image.Tag IsNot Nothing)
         Return Main
