@@ -264,7 +264,7 @@ Partial Public Class ClassicMain
         End If
 
 
-        If My.Settings.Cl2Show_A_out_Check = True Then
+        If My.Settings.Cl3Show_A_out_Check = True Then
             C3Data3.Visible = True
             C3L3.Visible = True
         Else
@@ -280,7 +280,7 @@ Partial Public Class ClassicMain
             C3L4.Visible = False
         End If
 
-        If My.Settings.CL2AmpHours_Day_Check = True Then
+        If My.Settings.CL3AmpHours_Day_Check = True Then
             C3Data5.Visible = True
             C3L5.Visible = True
         Else

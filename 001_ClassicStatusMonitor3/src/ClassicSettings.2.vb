@@ -25,6 +25,9 @@ Partial Public Class ClassicSettings
         ReadValue1.Classic2_Name = My.Settings.Classic2Name
         ReadValue1.C2Con_TimeOut = My.Settings.C2ConTimeOut
 
+        ReadValue1.Classic3_Ip = My.Settings.Classic3IP
+        ReadValue1.Classic3_Port = My.Settings.Classic3Port
+        ReadValue1.Classic3_Name = My.Settings.Classic3Name
         ReadValue1.C3Con_TimeOut = My.Settings.C3ConTimeOut
 
         With ClassicMain
@@ -210,7 +213,7 @@ Partial Public Class ClassicSettings
         End If
 
         With ClassicMain
-            .Classic3GroupBox.Text = (ReadValue1.Classic2_Name) & "   IP :  " & ReadValue1.Classic2_Ip & ":" & ReadValue1.Classic2_Port & "  , " & TimeOfDay.ToShortTimeString
+            .Classic3GroupBox.Text = (ReadValue1.Classic3_Name) & "   IP :  " & ReadValue1.Classic3_Ip & ":" & ReadValue1.Classic3_Port & "  , " & TimeOfDay.ToShortTimeString
         End With
 
         If My.Settings.CL3Show_V_Bat_Check = True Then
@@ -221,7 +224,7 @@ Partial Public Class ClassicSettings
             ClassicMain.C3DatBatVolt.Visible = False
         End If
 
-        If My.Settings.CL2Charge_Status_Check = True Then
+        If My.Settings.CL3Charge_Status_Check = True Then
             ClassicMain.C3DataChrState.Visible = True
             ClassicMain.Cl3ChrgStatLab.Visible = True
         Else

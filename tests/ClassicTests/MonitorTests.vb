@@ -84,6 +84,30 @@ Public Class MonitorTests
     End Sub
 
     <Fact>
+    Public Sub Classic3ReadingsFollowClassic3sOwnBoxes()
+        Dim port3 = ClosedPort()
+        PointSettings(ClosedPort(), 0, port3)
+        Settings.Cl2Show_A_out_Check = True
+        Settings.Cl3Show_A_out_Check = False
+        Settings.CL2AmpHours_Day_Check = True
+        Settings.CL3AmpHours_Day_Check = False
+        Settings.CL2Charge_Status_Check = True
+        Settings.CL3Charge_Status_Check = False
+        Settings.Classic3Name = "Shed"
+        Dim form = ShowMain()
+        Assert.False(form.C3Data3.Visible)
+        Assert.False(form.C3Data5.Visible)
+
+        RaiseMouseUp(form.SettingsPictureBox1)
+        Dialog.Clasic3Name_TextBox.Text = "Barn"
+        Dialog.OK_Button.PerformClick()
+        Assert.False(form.C3DataChrState.Visible)
+        Assert.False(form.C3Data3.Visible)
+        Assert.StartsWith("Barn   IP :  127.0.0.1:" & port3 & "  , ", form.Classic3GroupBox.Text)
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub SettingsDialogStopsPollingAndOkOrCancelRestartsIt()
         Dim device = StartDevice(PollRegisters)
         PointSettings(device.Port)
