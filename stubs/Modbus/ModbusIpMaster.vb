@@ -66,11 +66,17 @@ Namespace Modbus.Device
                 stream.Write(frame, 0, frame.Length)
                 Try
                     Return ReadReply(stream, functionCode)
-                Catch ex As IOException When attempt < Transport.Retries AndAlso TypeOf ex.InnerException Is SocketException AndAlso
-                    CType(ex.InnerException, SocketException).SocketErrorCode = SocketError.TimedOut
+                Catch ex As IOException When attempt < Transport.Retries AndAlso TimedOut(ex)
                     attempt += 1
                 End Try
             Loop
+        End Function
+
+        ' A read that waited longer than ReadTimeout; Mono reports it as WouldBlock.
+        Private Shared Function TimedOut(ex As IOException) As Boolean
+            Dim inner = TryCast(ex.InnerException, SocketException)
+            Return inner IsNot Nothing AndAlso
+                (inner.SocketErrorCode = SocketError.TimedOut OrElse inner.SocketErrorCode = SocketError.WouldBlock)
         End Function
 
         ' Reads replies until the one for the current transaction arrives.

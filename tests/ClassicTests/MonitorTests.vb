@@ -1,4 +1,7 @@
 Imports System.Drawing
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Threading
 Imports Xunit
 
 Public Class MonitorTests
@@ -46,6 +49,30 @@ Public Class MonitorTests
         Assert.Equal("650W", form.C1Data8.Text)
         form.Close()
         device.Stop()
+    End Sub
+
+    <Fact>
+    Public Sub SilentClassic1IsAskedAgainBeforeTheErrorShows()
+        Dim silent As New TcpListener(IPAddress.Loopback, 0)
+        silent.Start()
+        Dim requests = 0
+        Dim listen As New Thread(Sub()
+                                     Using client = silent.AcceptTcpClient()
+                                         Dim frame(11) As Byte
+                                         While client.GetStream().Read(frame, 0, 12) > 0
+                                             requests += 1
+                                         End While
+                                     End Using
+                                 End Sub)
+        listen.IsBackground = True
+        listen.Start()
+        PointSettings(CType(silent.LocalEndpoint, IPEndPoint).Port)
+        Dim form = ShowMain()
+        Assert.Equal(4, requests)
+        Assert.StartsWith("C1 Error Exception occurred", form.ExceptionMessageTextLabel.Text)
+        Assert.True(form.ErrorPicture_Box1.Visible)
+        form.Close()
+        silent.Stop()
     End Sub
 
     <Fact>
