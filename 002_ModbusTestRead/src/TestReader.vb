@@ -135,11 +135,11 @@ Public Class TestReader
                     Case Sockets.SocketError.Fault
                         MsgBox(" Bad Ip Address  10014")
                     Case Sockets.SocketError.ConnectionRefused
-                        MsgBox("The Requested Remote Ip/Port " & ipAddress & ":" & tcpPort & _
+                        MsgBox("The Requested Remote Ip/Port " & Test_ipAddress & ":" & Test_tcpPort & _
                                vbCr & " Is Not Available, Maybe Buzzy" & vbCr & " Make sure Device on and Connected to Network." & vbCr _
                                 & " Make sure Settings, Ip Address/Port is correct. 10061")
                     Case Sockets.SocketError.AddressNotAvailable
-                        MsgBox("The Requested Remote Ip/Port " & ipAddress & ":" & tcpPort & _
+                        MsgBox("The Requested Remote Ip/Port " & Test_ipAddress & ":" & Test_tcpPort & _
                                " Is Not Available" & vbCr & "Make sure Device on and Connected to Network." & vbCr & " Make sure Settings, Ip Address/Port is correct.  10049")
                     Case Else
                         MsgBox("Error occurred" & ex.SocketErrorCode)
