@@ -22,14 +22,20 @@ Public Class TestReader
     End Sub
 
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
-        Test_tcpPort = TextBox2.Text
+        ' Empty or not a port number gives 0, which the Read reports as not available.
+        UShort.TryParse(TextBox2.Text, Test_tcpPort)
     End Sub
 
     Private Sub StartButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton1.Click
         ' The box holds the register number as listed in the map, and the read address is one
         ' less, so entering 4101 reads address 4100.
-        Test_StartRegister = CUShort(StartRegisterTextBox.Text - 1)
-        Test_NumbOf = CUShort(NumOfRegisterTextBox.Text)
+        Try
+            Test_StartRegister = CUShort(StartRegisterTextBox.Text - 1)
+            Test_NumbOf = CUShort(NumOfRegisterTextBox.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
         Data1TextBox.Text = ""
         Data2TextBox.Text = ""
         Data3TextBox.Text = ""

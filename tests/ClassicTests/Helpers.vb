@@ -100,6 +100,22 @@ Module Helpers
         GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
     End Sub
 
+    ' Runs the action, closing each message box it opens as a click on OK would; gives how many.
+    Function CloseMessageBoxes(action As Action) As Integer
+        Dim closed = 0
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToArray()
+                                           box.Close()
+                                           closed += 1
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return closed
+    End Function
+
     ' The placeholder art is one blank picture, so each image My.Resources hands out carries its name.
     Private Sub TagImages()
         GetType(ClassicStatusMonitor3.My.Resources.Resources).GetField("resourceMan", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, New TaggedResources())

@@ -24,6 +24,7 @@ Public Class ReaderTests
         Dim reader As New ModbusTestRead.TestReader()
         reader.Show()
         reader.TextBox1.Text = "127.0.0.1"
+        reader.TextBox2.Text = ""
         reader.TextBox2.Text = device.Port.ToString()
         reader.StartRegisterTextBox.Text = "4115"
         reader.NumOfRegisterTextBox.Text = "3"
@@ -40,6 +41,9 @@ Public Class ReaderTests
         reader.NumOfRegisterTextBox.Text = "x"
         Assert.Equal("", reader.StartRegisterTextBox.Text)
         Assert.Equal("", reader.NumOfRegisterTextBox.Text)
+        ' Read with the boxes empty only tells why.
+        Assert.Equal(1, CloseMessageBoxes(AddressOf reader.StartButton1.PerformClick))
+        Assert.Equal("532", reader.Data1TextBox.Text)
         reader.Close()
         device.Stop()
     End Sub
