@@ -487,7 +487,7 @@ Partial Public Class ClassicSettings
 
     Private Sub C1ConTimeOutComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1ConTimeOutComboBox.SelectedIndexChanged
 
-        ReadValue1.C2Con_TimeOut = C2ConTimeOutComboBox.Text
+        ReadValue1.C1Con_TimeOut = C1ConTimeOutComboBox.Text
 
     End Sub
 

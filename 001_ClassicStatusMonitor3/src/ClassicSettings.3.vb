@@ -19,7 +19,7 @@ Partial Public Class ClassicSettings
         ReadValue1.C3Con_TimeOut = C3ConTimeOutComboBox.Text
     End Sub
     Private Sub C1_UpDate_TimeComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles C1_UpDate_TimeComboBox.SelectedIndexChanged
-        ReadValue1.C1Con_TimeOut = C1ConTimeOutComboBox.Text
+        ReadValue1.C1UpDate_Time = C1_UpDate_TimeComboBox.Text
     End Sub
 
     ''' <summary>

@@ -139,6 +139,7 @@ Public Class MonitorTests
         Dim device = StartDevice(PollRegisters)
         PointSettings(device.Port)
         Settings.CL1Show_Watts_Check = True
+        Settings.C1UpDateTime = "2"
         Dim form = ShowMain()
         Assert.True(form.myTimer1.Enabled)
 
@@ -149,6 +150,10 @@ Public Class MonitorTests
         settingsDialog.AddSecondClassic_CheckBox.Checked = True
         Assert.True(form.Classic2GroupBox.Visible)
         settingsDialog.CL1Show_Watts_Check.Checked = False
+        settingsDialog.C1ConTimeOutComboBox.SelectedItem = "10"
+        settingsDialog.C1_UpDate_TimeComboBox.SelectedItem = "5"
+        Assert.Equal("10", ClassicStatusMonitor3.ReadValue1.C1Con_TimeOut)
+        Assert.Equal("5", ClassicStatusMonitor3.ReadValue1.C1UpDate_Time)
         settingsDialog.OK_Button.PerformClick()
         Assert.False(settingsDialog.Visible)
         Assert.False(form.C1Data2.Visible)
