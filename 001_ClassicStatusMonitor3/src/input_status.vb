@@ -19,18 +19,18 @@ Module input_status
         ' the Try.
         master = ModbusIpMaster.CreateIp(tcpClient)
 
-        'Set start address of the coils to read
+        'Set start address of the inputs to read
         Dim startAddress As UShort = 1 * &H10
-        'Set number of coils to read
+        'Set number of inputs to read
         Dim numInputs As UShort = 8
 
         'Sets the access timeout in milliseconds.
         master.Transport.ReadTimeout = 1000
 
-        ' A start of 1 * &H10 = 16 with a count of 8 reads coils 16 to 23.
+        ' A start of 1 * &H10 = 16 with a count of 8 reads inputs 16 to 23.
         Try
-            'Reads [numInputs] coils from master starting at [startAddress]
-            Dim discreteInputs As Boolean() = master.ReadCoils(slaveId, startAddress, numInputs)
+            'Reads [numInputs] discrete inputs from master starting at [startAddress]
+            Dim discreteInputs As Boolean() = master.ReadInputs(slaveId, startAddress, numInputs)
 
 
             ' write result to console...

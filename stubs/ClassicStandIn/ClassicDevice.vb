@@ -1,6 +1,6 @@
 ' Classic stand-in: a plain Modbus TCP server on 127.0.0.1 that plays the charge controller here,
-' since the device itself can't be had. It serves the register and coil values of a text file
-' (see classic.txt) to one client after another until it is stopped.
+' since the device itself can't be had. It serves the register and discrete input values of a
+' text file (see classic.txt) to one client after another until it is stopped.
 ' Start: mono ClassicStandIn.exe PORT REGISTER-FILE
 Imports System.Collections.Generic
 Imports System.IO
@@ -11,17 +11,17 @@ Imports System.Threading
 Public Class ClassicDevice
 
     Private ReadOnly registers As New Dictionary(Of Integer, UShort)
-    Private ReadOnly coils As New Dictionary(Of Integer, Boolean)
+    Private ReadOnly inputs As New Dictionary(Of Integer, Boolean)
     Private listener As TcpListener
 
-    ' Each line is "ADDRESS VALUE" for a holding register or "coil ADDRESS 0|1" for a coil, with
-    ' wire addresses; blank lines and lines starting with # are passed over.
+    ' Each line is "ADDRESS VALUE" for a holding register or "input ADDRESS 0|1" for a discrete
+    ' input, with wire addresses; blank lines and lines starting with # are passed over.
     Public Sub New(registerFile As String)
         For Each line In File.ReadAllLines(registerFile)
             Dim words = line.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
             If words.Length = 0 OrElse words(0).StartsWith("#") Then Continue For
-            If words(0).ToLowerInvariant() = "coil" Then
-                coils(CInt(words(1))) = CInt(words(2)) <> 0
+            If words(0).ToLowerInvariant() = "input" Then
+                inputs(CInt(words(1))) = CInt(words(2)) <> 0
             Else
                 registers(CInt(words(0))) = CUShort(words(1))
             End If
@@ -78,11 +78,11 @@ Public Class ClassicDevice
         Loop
     End Sub
 
-    ' Function 3 and function 1 from the file's values, 0 where it lists none; an exception reply
+    ' Function 3 and function 2 from the file's values, 0 where it lists none; an exception reply
     ' for any other function (code 1) or a count the protocol does not allow (code 3).
     Private Function Answer(pdu As Byte()) As Byte()
         Dim functionCode = pdu(0)
-        If (functionCode <> 3 AndAlso functionCode <> 1) OrElse pdu.Length < 5 Then Return {CByte(functionCode Or &H80), 1}
+        If (functionCode <> 3 AndAlso functionCode <> 2) OrElse pdu.Length < 5 Then Return {CByte(functionCode Or &H80), 1}
         Dim start = CInt(pdu(1)) << 8 Or pdu(2)
         Dim count = CInt(pdu(3)) << 8 Or pdu(4)
         If functionCode = 3 Then
@@ -98,13 +98,13 @@ Public Class ClassicDevice
             Next
             Return reply
         End If
-        If count < 1 OrElse count > 2000 Then Return {CByte(&H81), 3}
+        If count < 1 OrElse count > 2000 Then Return {CByte(&H82), 3}
         Dim bits(1 + (count + 7) \ 8) As Byte
-        bits(0) = 1
+        bits(0) = 2
         bits(1) = CByte((count + 7) \ 8)
         For i = 0 To count - 1
             Dim value As Boolean
-            If coils.TryGetValue(start + i, value) AndAlso value Then bits(2 + i \ 8) = bits(2 + i \ 8) Or CByte(1 << (i Mod 8))
+            If inputs.TryGetValue(start + i, value) AndAlso value Then bits(2 + i \ 8) = bits(2 + i \ 8) Or CByte(1 << (i Mod 8))
         Next
         Return bits
     End Function

@@ -1,6 +1,6 @@
 ' Modbus library replacement: a small Modbus TCP master written for this project, standing in for
 ' the NModbus package (not served here). It holds only the members the programs call:
-' ModbusIpMaster.CreateIp, Transport.ReadTimeout/Retries, ReadHoldingRegisters and ReadCoils.
+' ModbusIpMaster.CreateIp, Transport.ReadTimeout/Retries, ReadHoldingRegisters and ReadInputs.
 Imports System.IO
 Imports System.Net.Sockets
 
@@ -44,14 +44,14 @@ Namespace Modbus.Device
             Return registers
         End Function
 
-        ' Function 1; the coils come packed eight to a byte, lowest address in the lowest bit.
-        Public Function ReadCoils(slaveAddress As Byte, startAddress As UShort, numberOfPoints As UShort) As Boolean()
-            Dim data = Request(slaveAddress, 1, startAddress, numberOfPoints)
-            Dim coils(numberOfPoints - 1) As Boolean
+        ' Function 2; the discrete inputs come packed eight to a byte, lowest address in the lowest bit.
+        Public Function ReadInputs(slaveAddress As Byte, startAddress As UShort, numberOfPoints As UShort) As Boolean()
+            Dim data = Request(slaveAddress, 2, startAddress, numberOfPoints)
+            Dim inputs(numberOfPoints - 1) As Boolean
             For i = 0 To numberOfPoints - 1
-                coils(i) = (data(i \ 8) >> (i Mod 8) And 1) = 1
+                inputs(i) = (data(i \ 8) >> (i Mod 8) And 1) = 1
             Next
-            Return coils
+            Return inputs
         End Function
 
         ' Sends one read request and returns the data bytes of its reply, after the byte count.

@@ -4,8 +4,8 @@ Imports Xunit
 Public Class ReaderTests
 
     <Fact>
-    Public Sub InputStatusPrintsTheEightCoils()
-        Dim device = StartDevice({"coil 16 1", "coil 18 1", "coil 23 1"}, 504)
+    Public Sub InputStatusPrintsTheEightInputs()
+        Dim device = StartDevice({"input 16 1", "input 18 1", "input 23 1"}, 504)
         Dim start As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "input_status.exe") & """") With {
             .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True}
         Using program = Process.Start(start)
