@@ -466,6 +466,8 @@ Partial Public Class ClassicMain
                     ' Returning from inside the Using block still disposes Client1.
                     Return
                 End Try
+                ' The connect completed in time; its wait handle is no longer needed.
+                C1AvailWaitHandle.Close()
 
                 Dim client As TcpClient
                 If asyncWaitResult And Client1.Connected Then

@@ -202,6 +202,11 @@ Module ReadValue1
 
             ExceptionMessage = "Error Exception occurred" + ex.ToString
 
+        Finally
+
+            ' Closed on every path, so a read that fails after the connect does not keep its socket.
+            If tcpClient IsNot Nothing Then tcpClient.Close()
+
         End Try
 
         ' Every path returns Data0; the register data is only available through the module fields.
