@@ -5,7 +5,7 @@
 # file:// URL.
 cd "$(dirname "$0")/.." || exit 1
 port=${1:-5020}
-exe=$(pwd)/001_ClassicStatusMonitor3/src/bin/Debug/net48/ClassicStatusMonitor3.exe
+exe=$(pwd)/ClassicStatusMonitor3/src/bin/Debug/net48/ClassicStatusMonitor3.exe
 dir=$HOME/.local/share/ClassicStatusMonitor3/ClassicStatusMonitor3.exe_Url_$(printf %s "file://$exe" | sha1sum | cut -c1-40)
 if [ ! -f "$dir/user.config" ]; then
   mkdir -p "$dir"
@@ -18,7 +18,7 @@ if [ ! -f "$dir/user.config" ]; then
     # that still holds its default as an empty value, which the next start can't read.
     awk -v port="$port" '/DefaultSettingValueAttribute\(/ { match($0, /DefaultSettingValueAttribute\("[^"]*"\)/); v = substr($0, RSTART + 30, RLENGTH - 32) }
       /Public Property/ { n = $3; sub(/\(\).*/, "", n); if (n ~ /^Classic[123]IP$/) v = "127.0.0.1"; if (n ~ /^Classic[123]Port$/) v = port
-        print "<setting name=\"" n "\" serializeAs=\"String\"><value>" v "</value></setting>" }' 001_ClassicStatusMonitor3/src/My/Settings.Designer.vb
+        print "<setting name=\"" n "\" serializeAs=\"String\"><value>" v "</value></setting>" }' ClassicStatusMonitor3/src/My/Settings.Designer.vb
     echo '</ClassicStatusMonitor3.My.MySettings></userSettings></configuration>'
   } > "$dir/user.config"
 fi
