@@ -1,4 +1,0 @@
-Partial Class ClassicSettings
-    Inherits System.Windows.Forms.Form
-
-End Class
