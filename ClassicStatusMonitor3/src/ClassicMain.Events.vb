@@ -325,7 +325,7 @@ Partial Public Class ClassicMain
     Private Sub main_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' The first poll runs before the timer starts, so readings appear as soon as the form is
         ' shown instead of after one full interval.
-        Clasic1UpDate()
+        Classic1UpDate()
 
         ' The interval is set before starting so the first tick comes one full update period after
         ' the initial poll.
@@ -344,7 +344,7 @@ Partial Public Class ClassicMain
         myTimer1.Stop()
         If ClassicSettings.Visible Then
         Else
-            Clasic1UpDate()
+            Classic1UpDate()
 
             ' The interval is reloaded on every tick, so a changed update time takes effect from
             ' the next cycle without restarting the form.

@@ -3,18 +3,18 @@ Partial Public Class ClassicMain
 
     Sub Main()
 
-        Clasic1UpDate()
+        Classic1UpDate()
 
     End Sub
 
-    Sub Clasic1UpDate()
+    Sub Classic1UpDate()
 
         ' Yellow marks a read in progress. It turns blue only after a good read, so on failure it
         ' stays yellow.
         ConectLedBox1.Image = My.Resources.led_yellow
 
         ' Totals are reset on every pass, so a controller that is disabled or fails adds 0 to the
-        ' sum in SkipIt instead of an old reading.
+        ' sum in Classic2And3UpDate instead of an old reading.
         TWatts1 = 0
         TWatts2 = 0
         TWatts3 = 0
@@ -31,16 +31,16 @@ Partial Public Class ClassicMain
 
         GetClassic1Data()
 
-        ' A read with 151 registers or with none counts as failed. SkipIt still runs before the
-        ' exit, so controllers 2 and 3 and the total watts are refreshed even when controller 1
-        ' fails.
-        If ReadValue1.ReturnedRegisters1.Length = "151" Or ReadValue1.ReturnedRegisters1.Length = 0 Then
+        ' A read with 151 registers or with none counts as failed. Classic2And3UpDate still runs
+        ' before the exit, so controllers 2 and 3 and the total watts are refreshed even when
+        ' controller 1 fails.
+        If ReadValue1.ReturnedRegisters1.Length = 151 Or ReadValue1.ReturnedRegisters1.Length = 0 Then
 
             ExceptionMessageTextLabel.Text = ReadValue1.ExceptionMessage1
 
             ErrorPicture_Box1.Visible = True
 
-            SkipIt()
+            Classic2And3UpDate()
 
             Exit Sub
 
@@ -49,7 +49,7 @@ Partial Public Class ClassicMain
         ReadValue1.ExceptionMessage1 = ""
 
         ' Charge state is the high byte of register 18. Example: 0x0403 gives 4.
-        Dim ChrState, BatVolt, Tempint, WattsToo, Temp, TempWatts As Decimal
+        Dim ChrState, BatVolt, Tempint, Watts, Temp, TempFahrenheit As Decimal
 
         'Charge state data
         ChrState = ReadValue1.ReturnedRegisters1(18) >> 8
@@ -69,15 +69,15 @@ Partial Public Class ClassicMain
         'Send data values to labels
         BatVoltLabel.Text = BatVolt & " V"
 
-        Dim ReturnedRegisters As UInt32 = CUInt(ReadValue1.ReturnedRegisters1(28))
+        Dim AuxRegister As UInt32 = CUInt(ReadValue1.ReturnedRegisters1(28))
 
         'Send AUG1 LED status to graphics box
-        Dim ReturnVal As UInt32 = ReturnedRegisters << 17
+        Dim Aux1Bit As UInt32 = AuxRegister << 17
         ' The left shift by 17 moves bit 14 of register 28 into the top bit, and the right shift
         ' by 31 leaves 0 or 1. Example: 0x4000 gives 1, 0x8000 gives 0.
-        ReturnVal >>= 31
+        Aux1Bit >>= 31
 
-        If ReturnVal = 1 Then
+        If Aux1Bit = 1 Then
             AUG1LedBox.Image = My.Resources.led_green
         Else
             AUG1LedBox.Image = My.Resources.led_Red
@@ -85,17 +85,15 @@ Partial Public Class ClassicMain
 
 
         'Send AUX2 LED status to graphics box
-        Dim ReturnVal1 As UInt32
+        Dim Aux2Bit As UInt32
 
-        BatVolt = ReadValue1.ReturnedRegisters1(28)
-
-        ' Write status of aux2 to ReturnVal1
-        ReturnVal1 = ReturnedRegisters << 16
+        ' Write status of aux2 to Aux2Bit
+        Aux2Bit = AuxRegister << 16
 
         ' With a shift of 16 this keeps bit 15 of register 28 instead. Example: 0x8000 gives 1.
-        ReturnVal1 >>= 31
+        Aux2Bit >>= 31
 
-        If ReturnVal1 = 1 Then
+        If Aux2Bit = 1 Then
             AUX2LedBox.Image = My.Resources.led_green
         Else
             AUX2LedBox.Image = My.Resources.led_red
@@ -111,10 +109,10 @@ Partial Public Class ClassicMain
         C1Data1.Text = Tempint & " V"
 
         'Watts
-        WattsToo = ReadValue1.ReturnedRegisters1(17)
+        Watts = ReadValue1.ReturnedRegisters1(17)
 
-        ' TWatts1 keeps the watts for the combined total shown by SkipIt.
-        TWatts1 = Convert.ToUInt32(WattsToo)
+        ' TWatts1 keeps the watts for the combined total shown by Classic2And3UpDate.
+        TWatts1 = Convert.ToUInt32(Watts)
 
         C1L2.Text = "Watts"
 
@@ -158,12 +156,12 @@ Partial Public Class ClassicMain
 
         ' The register is tenths of a degree Celsius, converted to Fahrenheit. Example: 253 gives
         ' 77.54, which rounds to 77.5 F.
-        TempWatts = Temp / 10 * 9 / 5 + 32
+        TempFahrenheit = Temp / 10 * 9 / 5 + 32
 
         'Round temperature to one decimal place
-        TempWatts = Math.Round(TempWatts, 1)
+        TempFahrenheit = Math.Round(TempFahrenheit, 1)
 
-        C1Data7.Text = TempWatts & " F"
+        C1Data7.Text = TempFahrenheit & " F"
 
         'Pass Classic Name, port, ip to Classic1GroupBox
         'Display time in GroupBox
@@ -188,7 +186,7 @@ Partial Public Class ClassicMain
             ExceptionMessageTextLabel.Text = ReadValue1.ExceptionMessage1
         End If
 
-        SkipIt()
+        Classic2And3UpDate()
 
 
     End Sub
@@ -198,13 +196,13 @@ Partial Public Class ClassicMain
     ''' Controllers 2 and 3 are read only when their settings are checked. An unchecked one gets the
     ''' empty LED and keeps 0 watts from the reset.
     ''' </summary>
-    Private Sub SkipIt()
+    Private Sub Classic2And3UpDate()
 
         If My.Settings.AddSecondClassic_check Then
 
             ConectLedBox2.Image = My.Resources.led_yellow
 
-            Clasic2UpDate()
+            Classic2UpDate()
 
         Else
             ConectLedBox2.Image = My.Resources.led_none
@@ -214,7 +212,7 @@ Partial Public Class ClassicMain
 
             ConectLedBox3.Image = My.Resources.led_yellow
 
-            Clasic3UpDate()
+            Classic3UpDate()
 
         Else
 
@@ -232,7 +230,7 @@ Partial Public Class ClassicMain
     ''' Reads controller 2 and fills its panel. Errors share the single message label and error
     ''' picture with controller 1, so a message here replaces controller 1's message.
     ''' </summary>
-    Private Sub Clasic2UpDate()
+    Private Sub Classic2UpDate()
 
         ReadValue1.Classic2_Ip = My.Settings.Classic2IP
 
@@ -244,7 +242,7 @@ Partial Public Class ClassicMain
 
         ' On failure the labels keep their previous values and the LED stays yellow. The group box
         ' title is not updated either.
-        If ReadValue1.ReturnedRegisters2.Length = "151" Or ReadValue1.ReturnedRegisters2.Length = 0 Then
+        If ReadValue1.ReturnedRegisters2.Length = 151 Or ReadValue1.ReturnedRegisters2.Length = 0 Then
 
             ExceptionMessageTextLabel.Text = ReadValue1.ExceptionMessage2
 
@@ -258,7 +256,7 @@ Partial Public Class ClassicMain
         ' updated either way.
         If ReadValue1.ReturnedRegisters2.Length <= 149 Then
 
-            Dim ChrState, BatVolt, Tempint, WattsToo, Temp, TempWatts As Decimal
+            Dim ChrState, BatVolt, Tempint, Watts, Temp, TempFahrenheit As Decimal
 
             'Charge state data
             ChrState = ReadValue1.ReturnedRegisters2(18) >> 8
@@ -279,27 +277,25 @@ Partial Public Class ClassicMain
 
             C2LBatv.Text = "Battery"
 
-            Dim ReturnedRegisters As UInt32 = CUInt(ReadValue1.ReturnedRegisters2(28))
+            Dim AuxRegister As UInt32 = CUInt(ReadValue1.ReturnedRegisters2(28))
 
             'Send AUG1 LED status to graphics box
-            Dim ReturnVal As UInt32 = ReturnedRegisters << 17
-            ReturnVal >>= 31
+            Dim Aux1Bit As UInt32 = AuxRegister << 17
+            Aux1Bit >>= 31
 
-            If ReturnVal = 1 Then
+            If Aux1Bit = 1 Then
                 AUX1LedRedC2Box.Image = My.Resources.led_green
             Else
                 AUX1LedRedC2Box.Image = My.Resources.led_red
             End If
 
             'Send AUG2 LED status to graphics box
-            Dim ReturnVal1 As UInt32
+            Dim Aux2Bit As UInt32
 
-            ReturnedRegisters = CUInt(ReadValue1.ReturnedRegisters2(28))
+            Aux2Bit = AuxRegister << 16
+            Aux2Bit >>= 31
 
-            ReturnVal1 = ReturnedRegisters << 16
-            ReturnVal1 >>= 31
-
-            If ReturnVal1 = 1 Then
+            If Aux2Bit = 1 Then
                 AUX2LedRedC2Box.Image = My.Resources.led_green
             Else
                 AUX2LedRedC2Box.Image = My.Resources.led_red
@@ -315,10 +311,10 @@ Partial Public Class ClassicMain
             C2Data1.Text = Tempint & " V"
 
             'Watts
-            WattsToo = ReadValue1.ReturnedRegisters2(17)
+            Watts = ReadValue1.ReturnedRegisters2(17)
 
             ' TWatts2 is set only on this path, so it stays 0 unless the fields above were filled.
-            TWatts2 = Convert.ToUInt32(WattsToo)
+            TWatts2 = Convert.ToUInt32(Watts)
 
             C2L2.Text = "Watts"
 
@@ -358,14 +354,14 @@ Partial Public Class ClassicMain
 
             Temp = ReadValue1.ReturnedRegisters2(30)
 
-            TempWatts = Temp / 10 * 9 / 5 + 32
+            TempFahrenheit = Temp / 10 * 9 / 5 + 32
 
             'Round temperature to one decimal place
-            TempWatts = Math.Round(TempWatts, 1)
+            TempFahrenheit = Math.Round(TempFahrenheit, 1)
 
             C2L7.Text = "Temp"
 
-            C2Data7.Text = TempWatts & " F"
+            C2Data7.Text = TempFahrenheit & " F"
 
         End If
 
@@ -395,7 +391,7 @@ Partial Public Class ClassicMain
     ''' Reads controller 3. Unlike controller 2, there is no early exit, so the title and LED always
     ''' update after GetClassic3Data.
     ''' </summary>
-    Private Sub Clasic3UpDate()
+    Private Sub Classic3UpDate()
 
         ReadValue1.Classic3_Ip = My.Settings.Classic3IP
 
@@ -409,7 +405,7 @@ Partial Public Class ClassicMain
         ' 2.
         If ReadValue1.ReturnedRegisters3.Length <= 149 Then
 
-            Dim ChrState, BatVolt, Tempint, WattsToo, Temp, TempWatts As Decimal
+            Dim ChrState, BatVolt, Tempint, Watts, Temp, TempFahrenheit As Decimal
 
             'Charge state data
             ChrState = ReadValue1.ReturnedRegisters3(18) >> 8
@@ -430,27 +426,25 @@ Partial Public Class ClassicMain
 
             C3LBatv.Text = "Battery"
 
-            Dim ReturnedRegisters As UInt32 = CUInt(ReadValue1.ReturnedRegisters3(28))
+            Dim AuxRegister As UInt32 = CUInt(ReadValue1.ReturnedRegisters3(28))
 
             'Send AUG1 LED status to graphics box
-            Dim ReturnVal As UInt32 = ReturnedRegisters << 17
-            ReturnVal >>= 31
+            Dim Aux1Bit As UInt32 = AuxRegister << 17
+            Aux1Bit >>= 31
 
-            If ReturnVal = 1 Then
+            If Aux1Bit = 1 Then
                 AUX1LedRedC3Box.Image = My.Resources.led_green
             Else
                 AUX1LedRedC3Box.Image = My.Resources.led_red
             End If
 
             'Send AUG2 LED status to graphics box
-            Dim ReturnVal1 As UInt32
+            Dim Aux2Bit As UInt32
 
-            ReturnedRegisters = CUInt(ReadValue1.ReturnedRegisters3(28))
+            Aux2Bit = AuxRegister << 16
+            Aux2Bit >>= 31
 
-            ReturnVal1 = ReturnedRegisters << 16
-            ReturnVal1 >>= 31
-
-            If ReturnVal1 = 1 Then
+            If Aux2Bit = 1 Then
                 AUX2LedRedC3Box.Image = My.Resources.led_green
             Else
                 AUX2LedRedC3Box.Image = My.Resources.led_red
@@ -466,10 +460,10 @@ Partial Public Class ClassicMain
             C3Data1.Text = Tempint & " V"
 
             'Watts
-            WattsToo = ReadValue1.ReturnedRegisters3(17)
+            Watts = ReadValue1.ReturnedRegisters3(17)
 
-            ' TWatts3 keeps the watts for the combined total shown by SkipIt.
-            TWatts3 = Convert.ToUInt32(WattsToo)
+            ' TWatts3 keeps the watts for the combined total shown by Classic2And3UpDate.
+            TWatts3 = Convert.ToUInt32(Watts)
 
             C3L2.Text = "Watts"
 
@@ -509,14 +503,14 @@ Partial Public Class ClassicMain
 
             Temp = ReadValue1.ReturnedRegisters3(30)
 
-            TempWatts = Temp / 10 * 9 / 5 + 32
+            TempFahrenheit = Temp / 10 * 9 / 5 + 32
 
             'Round temperature to one decimal place
-            TempWatts = Math.Round(TempWatts, 1)
+            TempFahrenheit = Math.Round(TempFahrenheit, 1)
 
             C3L7.Text = "Temp"
 
-            C3Data7.Text = TempWatts & " F"
+            C3Data7.Text = TempFahrenheit & " F"
 
         End If
 
