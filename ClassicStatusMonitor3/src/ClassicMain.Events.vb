@@ -2,7 +2,6 @@ Imports System.Net.Sockets
 
 Imports System.Threading
 Imports Modbus.Device
-Imports Modbus.Data
 Imports Modbus
 Partial Public Class ClassicMain
     Inherits System.Windows.Forms.Form
@@ -13,7 +12,7 @@ Partial Public Class ClassicMain
     ''' ReadValue1, and shows or hides each reading according to the user's choices. Settings are
     ''' read only here, so changes made later do not affect visibility until the form loads again.
     ''' </summary>
-    Private Sub main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub ClassicMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Size = My.Settings.MyMainFormSize
         Me.Location = My.Settings.MyMainFormLocation
 
@@ -322,7 +321,7 @@ Partial Public Class ClassicMain
 
     End Sub
 
-    Private Sub main_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub ClassicMain_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' The first poll runs before the timer starts, so readings appear as soon as the form is
         ' shown instead of after one full interval.
         Classic1UpDate()
@@ -442,7 +441,7 @@ Partial Public Class ClassicMain
             Using Client1 = New System.Net.Sockets.TcpClient()
                 ' TcpClient.Connect has no timeout of its own. The connect is started
                 ' asynchronously and the wait handle below bounds how long the poll blocks.
-                Dim connectResult1 As IAsyncResult = Client1.BeginConnect(CStr(ReadValue1.Classic1_Ip), CStr(ReadValue1.Classic1_Port), Nothing, Nothing)
+                Dim connectResult1 As IAsyncResult = Client1.BeginConnect(ReadValue1.Classic1_Ip, ReadValue1.Classic1_Port, Nothing, Nothing)
                 Dim C1AvailWaitHandle = connectResult1.AsyncWaitHandle
 
                 Dim asyncWaitResult As Boolean
@@ -469,11 +468,9 @@ Partial Public Class ClassicMain
                 ' The connect completed in time; its wait handle is no longer needed.
                 C1AvailWaitHandle.Close()
 
-                Dim client As TcpClient
                 If asyncWaitResult And Client1.Connected Then
-                    client = Client1
 
-                    Dim master As ModbusIpMaster = ModbusIpMaster.CreateIp(client)
+                    Dim master As ModbusIpMaster = ModbusIpMaster.CreateIp(Client1)
                     ' Each Modbus request waits up to 1000 ms and is retried up to 3 times. A
                     ' device that accepts the connection but never answers can hold up the poll
                     ' for several seconds beyond the connect timeout.
@@ -507,10 +504,10 @@ Partial Public Class ClassicMain
                     ReadValue1.ExceptionMessage1 = "C1 Bad Ip Address  10014 "
                 Case Sockets.SocketError.TimedOut
 
-                    ReadValue1.ExceptionMessage1 = CStr(ReadValue1.Classic1_Ip) & "  C1 Connection timeout,  Not Available or Lost Connection"
+                    ReadValue1.ExceptionMessage1 = ReadValue1.Classic1_Ip & "  C1 Connection timeout,  Not Available or Lost Connection"
                 Case Sockets.SocketError.ConnectionRefused
 
-                    ReadValue1.ExceptionMessage1 = CStr(ReadValue1.Classic1_Ip) & "  C1 Refused Connection On Port :" & ReadValue1.Classic1_Port & "  10061"
+                    ReadValue1.ExceptionMessage1 = ReadValue1.Classic1_Ip & "  C1 Refused Connection On Port :" & ReadValue1.Classic1_Port & "  10061"
                 Case Sockets.SocketError.IsConnected
 
                     ReadValue1.ExceptionMessage1 = "C1 Socket is already connected 10156"
@@ -524,7 +521,6 @@ Partial Public Class ClassicMain
                     ReadValue1.ExceptionMessage1 = "Error occurred" & CType(ex.SocketErrorCode, String)
             End Select
         Catch ex As System.InvalidOperationException
-            ReadValue1.ExceptionMessage1 = "C1 Error: InvalidOperationExceptio"
             ReadValue1.ExceptionMessage1 = "C1 Error:  " & ex.ToString
 
         Catch ex As System.AccessViolationException
@@ -553,8 +549,8 @@ Partial Public Class ClassicMain
 
             Using tcpClient2 = New System.Net.Sockets.TcpClient()
 
-                Dim connectResult As IAsyncResult = tcpClient2.BeginConnect(CStr(ReadValue1.Classic2_Ip), CStr(ReadValue1.Classic2_Port), Nothing, Nothing)
-                Dim C1AvailWaitHandle = connectResult.AsyncWaitHandle
+                Dim connectResult As IAsyncResult = tcpClient2.BeginConnect(ReadValue1.Classic2_Ip, ReadValue1.Classic2_Port, Nothing, Nothing)
+                Dim C2AvailWaitHandle = connectResult.AsyncWaitHandle
 
                 'Wait for the connection to complete, or for timeout
                 Dim asyncWaitResult As Boolean
@@ -566,8 +562,6 @@ Partial Public Class ClassicMain
                         ReadValue1.ExceptionMessage2 = "C2 No Device Found At " & ReadValue1.Classic2_Ip
                         Throw New TimeoutException
                     Else
-                        asyncWaitResult = True
-
                         ' EndConnect completes the asynchronous connect. If the connect failed, it
                         ' raises the failure as a SocketException, which the outer handler turns
                         ' into a message.
@@ -582,7 +576,7 @@ Partial Public Class ClassicMain
                 Finally
                     ' The Finally block closes the wait handle on every path, including the
                     ' timeout path that returns early.
-                    C1AvailWaitHandle.Close()
+                    C2AvailWaitHandle.Close()
 
                 End Try
 
@@ -610,10 +604,10 @@ Partial Public Class ClassicMain
                     ReadValue1.ExceptionMessage2 = "C2 Bad Ip Address  10014 "
                 Case Sockets.SocketError.TimedOut
 
-                    ReadValue1.ExceptionMessage2 = CStr(ReadValue1.Classic2_Ip) & "  C2 Connection timeout,  Not Available or Lost Connection"
+                    ReadValue1.ExceptionMessage2 = ReadValue1.Classic2_Ip & "  C2 Connection timeout,  Not Available or Lost Connection"
                 Case Sockets.SocketError.ConnectionRefused
 
-                    ReadValue1.ExceptionMessage2 = CStr(ReadValue1.Classic2_Ip) & "  C2 Refused Connection On Port :" & ReadValue1.Classic2_Port & "  10061"
+                    ReadValue1.ExceptionMessage2 = ReadValue1.Classic2_Ip & "  C2 Refused Connection On Port :" & ReadValue1.Classic2_Port & "  10061"
                 Case Sockets.SocketError.IsConnected
 
                     ReadValue1.ExceptionMessage2 = "C2 Socket is already connected 10156"

@@ -540,7 +540,7 @@ Partial Public Class ClassicMain
     ''' Size and location are stored only in the Normal state, so maximized or minimized bounds are
     ''' never saved as the window's size.
     ''' </summary>
-    Private Sub main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub ClassicMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Capture and save current form size to user settings.
         If Me.WindowState = FormWindowState.Normal Then
