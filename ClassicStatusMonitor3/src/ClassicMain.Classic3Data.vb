@@ -47,15 +47,15 @@ Partial Public Class ClassicMain
 
             Try
 
-                Dim Returnvalue2 As IAsyncResult = client.BeginConnect(ReadValue1.Classic3_Ip, CInt(ReadValue1.Classic3_Port), Nothing, Nothing)
-                Dim WaitHandle2 As WaitHandle = Returnvalue2.AsyncWaitHandle
+                Dim connectResult3 As IAsyncResult = client.BeginConnect(ReadValue1.Classic3_Ip, CInt(ReadValue1.Classic3_Port), Nothing, Nothing)
+                Dim C3AvailWaitHandle As WaitHandle = connectResult3.AsyncWaitHandle
 
                 Try
 
                     ' Waits at most C3Con_TimeOut seconds. On timeout the socket is closed and the
                     ' TimeoutException is caught just below, which sets the final message and
                     ' leaves the Sub.
-                    If Not Returnvalue2.AsyncWaitHandle.WaitOne(System.TimeSpan.FromSeconds(ReadValue1.C3Con_TimeOut), False) Then
+                    If Not connectResult3.AsyncWaitHandle.WaitOne(System.TimeSpan.FromSeconds(ReadValue1.C3Con_TimeOut), False) Then
                         client.Close()
                         ReadValue1.ExceptionMessage3 = "C3 No Device Found At " & ReadValue1.Classic3_Ip & ":" & ReadValue1.Classic3_Port
                         Throw New TimeoutException()
@@ -65,7 +65,7 @@ Partial Public Class ClassicMain
 
                     ' A failed connect surfaces here as a SocketException, which the inner Try
                     ' does not catch, so the outer Select Case reports it.
-                    client.EndConnect(Returnvalue2)
+                    client.EndConnect(connectResult3)
                 Catch ex As TimeoutException
                     BoolConnected = False
                     ReadValue1.ExceptionMessage3 = "  C3 No Device Found Or Connection timed out At " & ReadValue1.Classic3_Ip & ":" & ReadValue1.Classic3_Port
@@ -74,7 +74,7 @@ Partial Public Class ClassicMain
                 Finally
                     ' Runs on every path, including the Exit Sub after a timeout; the outer
                     ' Finally likewise disposes the client.
-                    WaitHandle2.Close()
+                    C3AvailWaitHandle.Close()
 
                 End Try
                 ' End 2-10-08
@@ -103,45 +103,45 @@ Partial Public Class ClassicMain
 
                 Else
 
-                    ReadValue1.exceptionMessage3 = "C3 Not Available No Device Found At  Ip/Port  " & ReadValue1.Classic3_Ip & ":" & ReadValue1.Classic3_Port ' 1-15-08
+                    ReadValue1.ExceptionMessage3 = "C3 Not Available No Device Found At  Ip/Port  " & ReadValue1.Classic3_Ip & ":" & ReadValue1.Classic3_Port ' 1-15-08
                 End If
 
             Finally
-                If client IsNot Nothing Then DirectCast(client, IDisposable).Dispose()
+                If client IsNot Nothing Then client.Dispose()
             End Try
         Catch ex As SocketException
             Select Case ex.SocketErrorCode
                 Case SocketError.AccessDenied
-                    ReadValue1.exceptionMessage3 = "C3 Permission denied From Remote Device 10013 "
+                    ReadValue1.ExceptionMessage3 = "C3 Permission denied From Remote Device 10013 "
 
                 Case SocketError.Fault
-                    ReadValue1.exceptionMessage3 = "C3 Bad Ip Address  10014 "
+                    ReadValue1.ExceptionMessage3 = "C3 Bad Ip Address  10014 "
 
                 Case SocketError.TimedOut
-                    ReadValue1.exceptionMessage3 = ReadValue1.Classic3_Ip & "  C3 Connection timeout,  Not Available or Lost Connection" '1-15-08
+                    ReadValue1.ExceptionMessage3 = ReadValue1.Classic3_Ip & "  C3 Connection timeout,  Not Available or Lost Connection" '1-15-08
 
                 Case SocketError.ConnectionRefused
-                    ReadValue1.exceptionMessage3 = ReadValue1.Classic3_Ip & "  C3 Refused Connection On Port :" & ReadValue1.Classic3_Port & "  10061" '1-15-08
+                    ReadValue1.ExceptionMessage3 = ReadValue1.Classic3_Ip & "  C3 Refused Connection On Port :" & ReadValue1.Classic3_Port & "  10061" '1-15-08
 
                 Case SocketError.IsConnected
-                    ReadValue1.exceptionMessage3 = "C3 Socket is already connected 10156"
+                    ReadValue1.ExceptionMessage3 = "C3 Socket is already connected 10156"
 
                 Case SocketError.AddressNotAvailable
-                    ReadValue1.exceptionMessage3 = "C3 Requested Remote Ip address/Port Not Valid  10049"
+                    ReadValue1.ExceptionMessage3 = "C3 Requested Remote Ip address/Port Not Valid  10049"
                     ' MsgBox is modal and blocks this thread until the user closes it.
                     MsgBox("C3 The Requested Remote Ip/Port " & ReadValue1.Classic3_Ip & ":" & ReadValue1.Classic3_Port & " Is Not Available " & vbCr & "Make sure Device on and Connected to Network." & vbCr & " Make sure Settings, Ip Address/Port is correct.  10049")
                 Case Else
-                    ReadValue1.exceptionMessage3 = "C3 Error occurred" & CStr(ex.SocketErrorCode)
+                    ReadValue1.ExceptionMessage3 = "C3 Error occurred" & CStr(ex.SocketErrorCode)
                     Exit Sub
             End Select
         Catch ex As InvalidOperationException
-            ReadValue1.exceptionMessage3 = "C3 Error:  " & ex.ToString
+            ReadValue1.ExceptionMessage3 = "C3 Error:  " & ex.ToString
         Catch ex As AccessViolationException
-            ReadValue1.exceptionMessage3 = "C3 Error AccessViolation occurred " & ex.ToString
+            ReadValue1.ExceptionMessage3 = "C3 Error AccessViolation occurred " & ex.ToString
         Catch ex As ArgumentNullException
-            ReadValue1.exceptionMessage3 = "C3 Error ArgumentNullException occurred " & ex.ToString
+            ReadValue1.ExceptionMessage3 = "C3 Error ArgumentNullException occurred " & ex.ToString
         Catch ex As Exception
-            ReadValue1.exceptionMessage3 = "C3 Error Exception occurred " & ex.ToString
+            ReadValue1.ExceptionMessage3 = "C3 Error Exception occurred " & ex.ToString
             Exit Sub
         End Try
 
