@@ -80,7 +80,7 @@ Partial Public Class ClassicMain
         If Aux1Bit = 1 Then
             AUG1LedBox.Image = My.Resources.led_green
         Else
-            AUG1LedBox.Image = My.Resources.led_Red
+            AUG1LedBox.Image = My.Resources.led_red
         End If
 
 
@@ -216,7 +216,7 @@ Partial Public Class ClassicMain
 
         Else
 
-            ConectLedBox3.Image = My.Resources.led_None
+            ConectLedBox3.Image = My.Resources.led_none
 
         End If
 
