@@ -1,7 +1,6 @@
 Imports System.Text
 Imports Modbus
 Imports Modbus.Device
-Imports Modbus.Utility
 Imports System.Net.Sockets
 Module ReadValue1
 
@@ -62,7 +61,7 @@ Module ReadValue1
     Friend Function ReadRegisterValues(Register As Integer, NumbOf As Integer) As Object
 
         Dim master As ModbusIpMaster
-        Dim ReturnedLage As Integer
+        Dim ReturnedLength As Integer
 
         ' Cleared on each call, so an empty message after the call means every read completed.
         ' Callers read the results from the module arrays, not from the return value.
@@ -101,19 +100,19 @@ Module ReadValue1
 
                 Try
 
-                    ReturnedLage = responseData.Length
+                    ReturnedLength = responseData.Length
                     ' ReDim without Preserve discards the old contents. Entries are 0-based and
                     ' follow the order of the block starting at Register, so index n holds
                     ' register Register + n.
-                    ReDim ReturnedRegisters(0 To ReturnedLage - 1)
+                    ReDim ReturnedRegisters(0 To ReturnedLength - 1)
 
-                    Array.Copy(responseData, ReturnedRegisters, ReturnedLage)
+                    Array.Copy(responseData, ReturnedRegisters, ReturnedLength)
 
                     '**************************************
-                    ReturnedLage = responseDataA.Length
+                    ReturnedLength = responseDataA.Length
                     ' Index n holds register 4200 + n; GetIdName depends on this offset.
-                    ReDim ReturnedRegisters42(0 To ReturnedLage - 1)
-                    Array.Copy(responseDataA, ReturnedRegisters42, ReturnedLage)
+                    ReDim ReturnedRegisters42(0 To ReturnedLength - 1)
+                    Array.Copy(responseDataA, ReturnedRegisters42, ReturnedLength)
 
                     '**************************************
 
@@ -218,7 +217,6 @@ Module ReadValue1
 
     Friend Function GetIdName(RegisterValue As Integer) As String
 
-        Dim UpperByteString As String = ""
         Dim NameString As String = ""
         Dim CharacterLetter As String = ""
         Dim ByteArray As Byte()
@@ -238,14 +236,11 @@ Module ReadValue1
             ' gives its low character and then its high one. Example: 0x4241 gives "AB"; four
             ' registers give 8 characters.
             ByteArray = BitConverter.GetBytes(RegisterValue16)
-            UpperByteString = ByteArray(0)
-
-            CharacterLetter = ChrW(CInt(UpperByteString))
+            CharacterLetter = ChrW(ByteArray(0))
 
             NameString = NameString + CharacterLetter
 
-            UpperByteString = ByteArray(1)
-            CharacterLetter = ChrW(CInt(UpperByteString))
+            CharacterLetter = ChrW(ByteArray(1))
             NameString = NameString + CharacterLetter
         Next
 
@@ -255,7 +250,7 @@ Module ReadValue1
 
     Friend Function GetUnitIp(RegisterValue As Integer) As String
 
-        Dim UpperByteString As String = ""
+        Dim ByteString As String = ""
         Dim NameString As String = ""
         Dim StartNo As Integer
         Dim RegisterValue16 As UInt16
@@ -267,11 +262,11 @@ Module ReadValue1
                 RegisterValue16 = responseDataB(StartNo)
                 ByteArray = BitConverter.GetBytes(RegisterValue16)
 
-                UpperByteString = ByteArray(0)
-                NameString = NameString + UpperByteString + "."
+                ByteString = ByteArray(0)
+                NameString = NameString + ByteString + "."
 
-                UpperByteString = ByteArray(1)
-                NameString = NameString + UpperByteString
+                ByteString = ByteArray(1)
+                NameString = NameString + ByteString
 
                 If StartNo = 1 Then NameString = NameString + "."
             Next
