@@ -1,6 +1,5 @@
 Imports Modbus
 Imports Modbus.Device
-Imports Modbus.Data
 Imports System
 Imports System.IO.Ports
 Imports System.Net.Sockets

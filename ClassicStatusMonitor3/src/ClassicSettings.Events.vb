@@ -425,7 +425,7 @@ Partial Public Class ClassicSettings
 
         ReadValue1.ipAddress = Classic1IP_TextBox.Text
         ReadValue1.tcpPort = Classic1Port_TextBox.Text
-        ReadValue1.ReadRegisterValues("4100", "99")
+        ReadValue1.ReadRegisterValues(4100, 99)
 
         ' The label always gets the "C1 " prefix, but it stays hidden unless ExceptionMessage
         ' holds text.
@@ -451,7 +451,7 @@ Partial Public Class ClassicSettings
 
         ReadValue1.ipAddress = Classic2IP_TextBox.Text
         ReadValue1.tcpPort = Classic2Port_TextBox.Text
-        ReadValue1.ReadRegisterValues("4100", "99")
+        ReadValue1.ReadRegisterValues(4100, 99)
 
         ' The "C2 " prefix tells the user which test produced the message in the shared error
         ' label.
@@ -473,7 +473,7 @@ Partial Public Class ClassicSettings
 
         ReadValue1.ipAddress = Classic3IP_TextBox.Text
         ReadValue1.tcpPort = Classic3Port_TextBox.Text
-        ReadValue1.ReadRegisterValues("4100", "99")
+        ReadValue1.ReadRegisterValues(4100, 99)
 
         SettingErrorTxtLabel.Text = ("C3 ") & (ReadValue1.ExceptionMessage)
         If ReadValue1.ExceptionMessage <> "" Then SettingErrorTxtLabel.Visible = True Else SettingErrorTxtLabel.Visible = False
