@@ -49,15 +49,11 @@ Public Class TestReader
         HexTextBox.Text = ""
         DecTextBox.Text = ""
         Try
-            Dim valModbus As Object
             Try
                 IpClient = New TcpClient(Test_ipAddress, Test_tcpPort)
-                Dim valModbusUshort(15) As UInt16
                 Dim master As ModbusIpMaster = ModbusIpMaster.CreateIp(IpClient)
-                valModbus = master.ReadHoldingRegisters(Test_StartRegister, Test_NumbOf)
-                ' This replaces the 16-element array with the returned one, so its length is the
-                ' number of registers read and it bounds the loop below.
-                valModbusUshort = valModbus
+                ' Its length is the number of registers read, and it bounds the loop below.
+                Dim valModbusUshort As UInt16() = master.ReadHoldingRegisters(Test_StartRegister, Test_NumbOf)
                 ' With fewer than ten registers the first missing index throws, and the empty
                 ' Catch leaves the remaining boxes blank, as cleared above.
                 Try
@@ -169,7 +165,7 @@ Public Class TestReader
     ''' Copies the defaults into the boxes and the working fields, so a Read without edits uses
     ''' them.
     ''' </summary>
-    Private Sub TestRead_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub TestReader_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         TextBox1.Text = ipAddress
         TextBox2.Text = tcpPort
